@@ -1,0 +1,2 @@
+Public Class Help
+End Class
