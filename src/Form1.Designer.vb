@@ -22,8 +22,8 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.mainMenu1 = New System.Windows.Forms.MainMenu()
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem2 = New System.Windows.Forms.MenuItem()
+        Me.helpMenuItem = New System.Windows.Forms.MenuItem()
+        Me.aboutMenuItem = New System.Windows.Forms.MenuItem()
         Me.redTrack = New System.Windows.Forms.TrackBar()
         Me.blueTrack = New System.Windows.Forms.TrackBar()
         Me.greenTrack = New System.Windows.Forms.TrackBar()
@@ -33,16 +33,16 @@ Partial Class Form1
         '
         'mainMenu1
         '
-        Me.mainMenu1.MenuItems.Add(Me.MenuItem1)
-        Me.mainMenu1.MenuItems.Add(Me.MenuItem2)
+        Me.mainMenu1.MenuItems.Add(Me.helpMenuItem)
+        Me.mainMenu1.MenuItems.Add(Me.aboutMenuItem)
         '
-        'MenuItem1
+        'helpMenuItem
         '
-        Me.MenuItem1.Text = "Help"
+        Me.helpMenuItem.Text = "Help"
         '
-        'MenuItem2
+        'aboutMenuItem
         '
-        Me.MenuItem2.Text = "About"
+        Me.aboutMenuItem.Text = "About"
         '
         'redTrack
         '
@@ -113,7 +113,7 @@ Partial Class Form1
     Friend WithEvents greenTrack As System.Windows.Forms.TrackBar
     Friend WithEvents colorOutput As System.Windows.Forms.Label
     Friend WithEvents textOutput As System.Windows.Forms.Label
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents helpMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents aboutMenuItem As System.Windows.Forms.MenuItem
 
 End Class

@@ -126,10 +126,10 @@ Public Class Form1
         ' example, 10 * 17 = 170 = &HAA, and 15 * 17 = 255.
         colorOutput.BackColor = Color.FromArgb(17 * redValue, 17 * greenValue, 17 * blueValue)
     End Sub
-    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
+    Private Sub helpMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles helpMenuItem.Click
         Help.Show()
     End Sub
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+    Private Sub aboutMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles aboutMenuItem.Click
         About.Show()
     End Sub
 End Class
