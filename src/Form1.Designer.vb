@@ -46,7 +46,7 @@ Partial Class Form1
         '
         'redTrack
         '
-        Me.redTrack.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.redTrack.BackColor = System.Drawing.Color.FromArgb(255, 192, 192)
         Me.redTrack.Location = New System.Drawing.Point(42, 119)
         Me.redTrack.Maximum = 15
         Me.redTrack.Name = "redTrack"
@@ -56,7 +56,7 @@ Partial Class Form1
         '
         'blueTrack
         '
-        Me.blueTrack.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.blueTrack.BackColor = System.Drawing.Color.FromArgb(192, 224, 255)
         Me.blueTrack.Location = New System.Drawing.Point(176, 119)
         Me.blueTrack.Maximum = 15
         Me.blueTrack.Name = "blueTrack"
@@ -66,7 +66,7 @@ Partial Class Form1
         '
         'greenTrack
         '
-        Me.greenTrack.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.greenTrack.BackColor = System.Drawing.Color.FromArgb(192, 255, 192)
         Me.greenTrack.Location = New System.Drawing.Point(110, 119)
         Me.greenTrack.Maximum = 15
         Me.greenTrack.Name = "greenTrack"
